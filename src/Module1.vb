@@ -1,0 +1,39 @@
+Imports System.Data.OleDb
+
+Module Module1
+    ''' <summary>
+    ''' The database path is built from Application.StartupPath, so CharityDb.mdb must sit in the
+    ''' same folder as the executable.
+    ''' </summary>
+    Public ConStr As String = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source =" _
+                              & Application.StartupPath & "\CharityDb.mdb;" _
+                              & "Persist Security Info=True;" _
+                              & "Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
+
+    ''' <summary>
+    ''' Every adapter below shares this one connection; Fill opens it when closed and closes it
+    ''' again afterwards.
+    ''' </summary>
+    Public conn As OleDbConnection = New OleDbConnection(ConStr)
+    Public povertyDataset As New DataSet
+    Public classdataset As New DataSet
+    Public supervisordataset As New DataSet
+    Public familycodedataset As New DataSet
+    Public povertySqlstr As String = "select poverty from poverty "
+    Public supervisorsqlstr As String = "select supervisor from supervisor"
+    Public classsqlstr As String = "select classification from class"
+    Public familycodesqlstr As String = "select f_code from family_info "
+    ''' <summary>
+    ''' Each adapter takes its query text here, so reassigning a query string afterwards leaves the
+    ''' adapter unchanged.
+    ''' </summary>
+    Public povertyData As OleDbDataAdapter = New OleDbDataAdapter _
+                                       (povertySqlstr, conn)
+    Public classdata As OleDbDataAdapter = New OleDbDataAdapter _
+                                       (classsqlstr, conn)
+    Public supervisordata As OleDbDataAdapter = New OleDbDataAdapter _
+                                      (supervisorsqlstr, conn)
+    Public familycodedata As OleDbDataAdapter = New OleDbDataAdapter _
+                                      (familycodesqlstr, conn)
+    Public passport As Integer = 0
+End Module
