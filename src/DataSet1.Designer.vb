@@ -2618,3 +2618,30 @@ Public Class DataSet1
         End Property
     End Class
 End Class
+
+Namespace DataSet1TableAdapters
+
+    Partial Public Class f4TableAdapter
+        Inherits Global.charityApplication.TableAdapterBase
+
+        Public Function Fill(ByVal dataTable As DataSet1.f4DataTable) As Integer
+            Return Me.FillFrom(dataTable, "SELECT T1_f_code, paterfamilias, f_type, f_poverty, father, mother, f_supervisor, T2_f_code, p_name, p_kinship, p_gender, p_age, p_job FROM f4")
+        End Function
+    End Class
+
+    Partial Public Class f5TableAdapter
+        Inherits Global.charityApplication.TableAdapterBase
+
+        Public Function Fill(ByVal dataTable As DataSet1.f5DataTable) As Integer
+            Return Me.FillFrom(dataTable, "SELECT f_code, s_id, s_type, s_value, s_date FROM f5")
+        End Function
+    End Class
+
+    Partial Public Class charityTableAdapter
+        Inherits Global.charityApplication.TableAdapterBase
+
+        Public Function Fill(ByVal dataTable As DataSet1.charityDataTable) As Integer
+            Return Me.FillFrom(dataTable, "SELECT name, serial, tel, address FROM charity")
+        End Function
+    End Class
+End Namespace

@@ -1271,3 +1271,22 @@ Partial Public Class DataSet2
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Public Delegate Sub charityRowChangeEventHandler(ByVal sender As Object, ByVal e As charityRowChangeEvent)
 End Class
+
+Namespace DataSet2TableAdapters
+
+    Partial Public Class f7TableAdapter
+        Inherits Global.charityApplication.TableAdapterBase
+
+        Public Function Fill(ByVal dataTable As DataSet2.f7DataTable) As Integer
+            Return Me.FillFrom(dataTable, "SELECT f_code, paterfamilias, f_type, f_poverty, father, mother, f_notes, f_telephone, f_supervisor FROM f7")
+        End Function
+    End Class
+
+    Partial Public Class charityTableAdapter
+        Inherits Global.charityApplication.TableAdapterBase
+
+        Public Function Fill(ByVal dataTable As DataSet2.charityDataTable) As Integer
+            Return Me.FillFrom(dataTable, "SELECT name, serial, tel, address FROM charity")
+        End Function
+    End Class
+End Namespace

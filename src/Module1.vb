@@ -36,4 +36,16 @@ Module Module1
     Public familycodedata As OleDbDataAdapter = New OleDbDataAdapter _
                                       (familycodesqlstr, conn)
     Public passport As Integer = 0
+
+    ''' <summary>
+    ''' Lists one column of a table in a drop-down list through one of the adapters and DataSets
+    ''' above; the DataSet is emptied first, so a screen opened again lists each value once.
+    ''' </summary>
+    Public Sub fillList(ByVal list As ComboBox, ByVal adapter As OleDbDataAdapter, ByVal data As DataSet,
+                        ByVal table As String, ByVal column As String)
+        data.Clear()
+        adapter.Fill(data, table)
+        list.DataSource = data.Tables(table)
+        list.DisplayMember = column
+    End Sub
 End Module

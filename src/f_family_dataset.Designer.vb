@@ -769,3 +769,14 @@ Partial Public Class f_family_dataset
         End Property
     End Class
 End Class
+
+Namespace f_family_datasetTableAdapters
+
+    Partial Public Class f6TableAdapter
+        Inherits Global.charityApplication.TableAdapterBase
+
+        Public Function Fill(ByVal dataTable As f_family_dataset.f6DataTable) As Integer
+            Return Me.FillFrom(dataTable, "SELECT f_code, paterfamilias, f_type, f_poverty, father, mother, f_supervisor FROM f6")
+        End Function
+    End Class
+End Namespace

@@ -19,6 +19,7 @@ Public Class subsidiesubdate
             TextBox3.DataBindings.Add("Text", dataset1, "subsidies.s_date")
             TextBox4.DataBindings.Add("Text", dataset1, "subsidies.s_notes")
 
+            familycodedataset.Clear()
             familycodedata.Fill(familycodedataset, "family_info")
             ComboBox1.DataSource = familycodedataset.Tables("family_info")
             ComboBox1.DisplayMember = "f_code"
