@@ -1,8 +1,8 @@
 Imports System.Data.OleDb
 
 ''' <summary>
-''' The grid and both text boxes share one DataSet, so choosing a row shows its classification value in
-''' both boxes; disabled TextBox1 keeps the value held in the data file, the key of the WHERE.
+''' The grid and both text boxes share one DataSet, so choosing a row shows its classification in
+''' both boxes; disabled TextBox1 keeps the current value, the key of the WHERE.
 ''' </summary>
 Public Class classubdate
     Private dataset1 As New DataSet
@@ -17,7 +17,7 @@ Public Class classubdate
             DataGridView1.DataMember = "class"
             DataGridView1.ColumnHeadersVisible = False
             TextBox1.DataBindings.Add("Text", dataset1, "class.classification")
-            TextBox2.DataBindings.Add("Text", dataset1, "class.classification", False, DataSourceUpdateMode.Never)
+            TextBox2.DataBindings.Add("Text", dataset1, "class.classification")
             conn.Close()
         Catch ex As Exception
             conn.Close()
@@ -64,8 +64,6 @@ Public Class classubdate
             cmd.Parameters.AddWithValue("@oldclassification", Trim(TextBox1.Text))
             conn.Open()
             cmd.ExecuteNonQuery()
-            dataset1.Clear()
-            dataadapter1.Fill(dataset1, "class")
             conn.Close()
             MsgBox("تم التعديل")
         Catch ex As Exception

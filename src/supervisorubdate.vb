@@ -1,8 +1,8 @@
 Imports System.Data.OleDb
 
 ''' <summary>
-''' The grid and both text boxes share one DataSet, so choosing a row shows its supervisor value in
-''' both boxes; disabled TextBox1 keeps the value held in the data file, the key of the WHERE.
+''' The grid and both text boxes share one DataSet, so choosing a row shows its supervisor in both
+''' boxes; disabled TextBox1 keeps the current value, the key of the WHERE.
 ''' </summary>
 Public Class supervisorubdate
     Private dataset1 As New DataSet
@@ -17,7 +17,7 @@ Public Class supervisorubdate
             DataGridView1.DataMember = "supervisor"
             DataGridView1.ColumnHeadersVisible = False
             TextBox1.DataBindings.Add("Text", dataset1, "supervisor.supervisor")
-            TextBox2.DataBindings.Add("Text", dataset1, "supervisor.supervisor", False, DataSourceUpdateMode.Never)
+            TextBox2.DataBindings.Add("Text", dataset1, "supervisor.supervisor")
             conn.Close()
         Catch ex As Exception
             conn.Close()
@@ -64,8 +64,6 @@ Public Class supervisorubdate
             cmd.Parameters.AddWithValue("@oldsupervisor", Trim(TextBox1.Text))
             conn.Open()
             cmd.ExecuteNonQuery()
-            dataset1.Clear()
-            dataadapter1.Fill(dataset1, "supervisor")
             conn.Close()
             MsgBox("تم التعديل")
         Catch ex As Exception

@@ -37,11 +37,23 @@ Public MustInherit Class ProgramFixture
         Module1.passport = 0
     End Sub
 
-    ''' <summary>Shows main, as the program starts; main_Load shows login inside it.</summary>
+    ''' <summary>Shows main, as the program starts (main_Load shows login inside it), then gives
+    ''' passport the value that a sign-in would.</summary>
     Protected Function StartMain(Optional ByVal withPassport As Integer = 0) As main
         Forms.main.Show()
         Module1.passport = withPassport
         Return Forms.main
+    End Function
+
+    ''' <summary>Clicks a menu item of main and returns the screen it opened inside main.</summary>
+    Protected Function Open(Of T As Form)(ByVal item As ToolStripMenuItem) As T
+        Answering(DialogResult.OK, AddressOf item.PerformClick)
+        Return Forms.main.MdiChildren.OfType(Of T)().Single(Function(f) Not TypeOf f Is login)
+    End Function
+
+    ''' <summary>main's menu item of that name, at any depth.</summary>
+    Protected Shared Function MenuItem(ByVal name As String) As ToolStripMenuItem
+        Return GetType(main).GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Forms.main)
     End Function
 
     ''' <summary>Runs action, answering each message box it opens with result.</summary>
@@ -60,8 +72,23 @@ Public MustInherit Class ProgramFixture
         End Using
     End Sub
 
+    ''' <summary>Clicks the button as a user does: the focus leaves the box typed in first.</summary>
     Protected Sub Click(ByVal button As Button, Optional ByVal result As DialogResult = DialogResult.OK)
+        button.FindForm().ActiveControl = button
         Answering(result, AddressOf button.PerformClick)
+    End Sub
+
+    ''' <summary>Types text into a box as a user does, the box taking the focus first.</summary>
+    Protected Shared Sub Type(ByVal box As Control, ByVal text As String)
+        box.FindForm().ActiveControl = box
+        box.Text = text
+    End Sub
+
+    ''' <summary>Makes the row whose column holds value the current row of the grid's binding, as
+    ''' a click on the row does (Mono's grid does not show rows refilled after DataSet.Clear).</summary>
+    Protected Shared Sub SelectRow(ByVal grid As DataGridView, ByVal column As String, ByVal value As String)
+        Dim manager As CurrencyManager = grid.FindForm().BindingContext(grid.DataSource, grid.DataMember)
+        manager.Position = Enumerable.Range(0, manager.Count).First(Function(i) CStr(CType(manager.List(i), DataRowView)(column)) = value)
     End Sub
 
     ''' <summary>Runs SQL on the data file itself, made from the schema first when it is missing.</summary>
@@ -83,10 +110,4 @@ Public MustInherit Class ProgramFixture
     Protected Shared Function Values(ByVal sql As String) As String()
         Return Query(sql).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray()
     End Function
-
-    ''' <summary>Selects the grid's row whose first cell holds value, as a click on it does.</summary>
-    Protected Shared Sub SelectRow(ByVal grid As DataGridView, ByVal column As String, ByVal value As String)
-        Dim row As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(column).Value) = value)
-        grid.CurrentCell = row.Cells(column)
-    End Sub
 End Class
