@@ -18,7 +18,7 @@ Public Class LoginTests
     End Sub
 
     <Fact>
-    Public Sub WrongPasswordIsRefusedAndMenusStayClosed()
+    Public Sub WrongPasswordIsRefusedAndMenusStayClosedButAbout()
         Dim window As main = StartMain()
         Forms.login.TextBox1.Text = "admin"
         Forms.login.TextBox2.Text = "wrong"
@@ -30,5 +30,9 @@ Public Class LoginTests
         Answering(DialogResult.OK, AddressOf window.بياناتالجمعيةToolStripMenuItem.PerformClick)
         Assert.Equal({"ليس لديك صلاحية للدخول لهذه الشاشة"}, Messages)
         Assert.DoesNotContain(window.MdiChildren, Function(f) TypeOf f Is charityupdate)
+
+        window.حولالبرنامجToolStripMenuItem.PerformClick()
+        Assert.True(Forms.help.Visible)
+        Assert.Null(Forms.help.MdiParent)
     End Sub
 End Class
