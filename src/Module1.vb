@@ -48,4 +48,16 @@ Module Module1
         list.DataSource = data.Tables(table)
         list.DisplayMember = column
     End Sub
+
+    ''' <summary>
+    ''' The passport whose bits are the checked boxes, the first box standing for bit 1, the next
+    ''' for 2, then 4, 8 and 16.
+    ''' </summary>
+    Public Function passportOf(ByVal ParamArray boxes() As CheckBox) As Integer
+        Dim checkedBits As Integer = 0
+        For bit As Integer = 0 To boxes.Length - 1
+            If boxes(bit).Checked Then checkedBits += 1 << bit
+        Next
+        Return checkedBits
+    End Function
 End Module

@@ -7,11 +7,7 @@ Imports System.Data.OleDb
 Public Class accounts_insert
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim newPassport As Integer = 0
-        Dim boxes() As CheckBox = {CheckBox1, CheckBox2, CheckBox3, CheckBox4, CheckBox5}
-        For bit As Integer = 0 To 4
-            If boxes(bit).Checked Then newPassport += 1 << bit
-        Next
+        Dim newPassport As Integer = passportOf(CheckBox1, CheckBox2, CheckBox3, CheckBox4, CheckBox5)
         Try
             Dim cmd = New OleDbCommand
             cmd.Connection = conn

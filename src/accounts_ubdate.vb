@@ -66,11 +66,7 @@ Public Class accounts_ubdate
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim newPassport As Integer = 0
-        Dim boxes() As CheckBox = {CheckBox1, CheckBox2, CheckBox3, CheckBox4, CheckBox5}
-        For bit As Integer = 0 To 4
-            If boxes(bit).Checked Then newPassport += 1 << bit
-        Next
+        Dim newPassport As Integer = passportOf(CheckBox1, CheckBox2, CheckBox3, CheckBox4, CheckBox5)
         Dim cmd = New OleDbCommand
         Try
             cmd.Connection = conn
