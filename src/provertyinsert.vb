@@ -29,6 +29,7 @@ Public Class provertyinsert
             ' another try.
             TextBox2.Clear()
         Catch ex As Exception
+            conn.Close()
         End Try
     End Sub
 

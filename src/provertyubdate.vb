@@ -22,6 +22,7 @@ Public Class provertyubdate
             conn.Close()
 
         Catch ex As Exception
+            conn.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -57,6 +58,7 @@ Public Class provertyubdate
             conn.Close()
 
         Catch ex As Exception
+            conn.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -80,6 +82,7 @@ Public Class provertyubdate
             conn.Close()
             MsgBox("تم التعديل")
         Catch ex As Exception
+            conn.Close()
             MsgBox(ex.Message)
         End Try
     End Sub

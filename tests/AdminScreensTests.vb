@@ -45,6 +45,37 @@ Public Class AdminScreensTests
         Assert.Single(Values("select * from " & table))
     End Sub
 
+    <Fact>
+    Public Sub NeedLevelRefusedByTheKeyLeavesLaterSavesAndScreensWorking()
+        Query("insert into poverty values ('high')")
+        Dim window As main = StartMain(31)
+        Dim screen As provertyinsert = Open(Of provertyinsert)(window.درجاتالحاجةToolStripMenuItem)
+        Type(screen.TextBox2, "high")
+        Click(screen.Button1)
+        Assert.Empty(Messages)
+        Type(screen.TextBox2, "moderate")
+        Click(screen.Button1)
+        Assert.Single(Messages)
+        Assert.Equal({"high", "moderate"}, Values("select poverty from poverty order by poverty"))
+
+        Open(Of charityupdate)(window.بياناتالجمعيةToolStripMenuItem)
+        Assert.Single(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub NeedLevelRenamedToAnExistingOneShowsTheErrorOnceAndLaterScreensOpen()
+        Query("insert into poverty values ('a'); insert into poverty values ('b')")
+        Dim window As main = StartMain(31)
+        Dim screen As provertyubdate = Open(Of provertyubdate)(window.درجاتالحاجةToolStripMenuItem1)
+        SelectRow(screen.DataGridView1, "poverty", "b")
+        Type(screen.TextBox2, "a")
+        Click(screen.Button3)
+        Assert.Contains("UNIQUE", Assert.Single(Messages))
+
+        Open(Of charityupdate)(window.بياناتالجمعيةToolStripMenuItem)
+        Assert.Single(Messages)
+    End Sub
+
     <Theory>
     <InlineData("درجاتالحاجةToolStripMenuItem1", "poverty", "poverty")>
     <InlineData("المشرفينToolStripMenuItem1", "supervisor", "supervisor")>
