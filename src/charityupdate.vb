@@ -40,6 +40,7 @@ Public Class charityupdate
 
         Catch ex As Exception
 
+            conn.Close()
             MsgBox((ex).Message)
 
         End Try
@@ -72,6 +73,7 @@ Public Class charityupdate
 
 
         Catch ex As Exception
+            conn.Close()
             MsgBox((ex).Message)
         End Try
     End Sub

@@ -17,7 +17,7 @@ Public Class classubdate
             DataGridView1.DataMember = "class"
             DataGridView1.ColumnHeadersVisible = False
             TextBox1.DataBindings.Add("Text", dataset1, "class.classification")
-            TextBox2.DataBindings.Add("Text", dataset1, "class.classification")
+            TextBox2.DataBindings.Add("Text", dataset1, "class.classification", False, DataSourceUpdateMode.Never)
             conn.Close()
         Catch ex As Exception
             conn.Close()
@@ -64,6 +64,8 @@ Public Class classubdate
             cmd.Parameters.AddWithValue("@oldclassification", Trim(TextBox1.Text))
             conn.Open()
             cmd.ExecuteNonQuery()
+            TextBox2.DataBindings("Text").WriteValue()
+            TextBox1.DataBindings("Text").ReadValue()
             conn.Close()
             MsgBox("تم التعديل")
         Catch ex As Exception

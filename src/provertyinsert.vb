@@ -30,6 +30,7 @@ Public Class provertyinsert
             TextBox2.Clear()
         Catch ex As Exception
             conn.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
 

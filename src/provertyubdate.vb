@@ -16,9 +16,10 @@ Public Class provertyubdate
             DataGridView1.DataMember = "poverty"
             DataGridView1.ColumnHeadersVisible = False
             ' Both boxes bind to the same column. Disabled TextBox1 keeps the current value, which
-            ' serves as the WHERE value on update.
+            ' serves as the WHERE value on update; TextBox2 writes to the row only once the update
+            ' is saved.
             TextBox1.DataBindings.Add("Text", dataset1, "poverty.poverty")
-            TextBox2.DataBindings.Add("Text", dataset1, "poverty.poverty")
+            TextBox2.DataBindings.Add("Text", dataset1, "poverty.poverty", False, DataSourceUpdateMode.Never)
             conn.Close()
 
         Catch ex As Exception
@@ -43,10 +44,10 @@ Public Class provertyubdate
 
         cmd.Connection = conn
         cmd.CommandType = CommandType.Text
-        ' Rows are matched by their text rather than a key, so every row with this text is
+        ' Rows are matched by their text rather than a key, so every row with the selected text is
         ' deleted.
         cmd.CommandText = "DELETE FROM poverty WHERE poverty =?"
-        cmd.Parameters.AddWithValue("@poverty", Trim(TextBox2.Text))
+        cmd.Parameters.AddWithValue("@poverty", Trim(TextBox1.Text))
 
         Try
             conn.Open()
@@ -79,6 +80,8 @@ Public Class provertyubdate
             cmd.Parameters.AddWithValue("@oldpoverty", Trim(TextBox1.Text))
             conn.Open()
             cmd.ExecuteNonQuery()
+            TextBox2.DataBindings("Text").WriteValue()
+            TextBox1.DataBindings("Text").ReadValue()
             conn.Close()
             MsgBox("تم التعديل")
         Catch ex As Exception

@@ -14,11 +14,11 @@ Public Class subsidiesinsert
             ComboBox1.DisplayMember = "f_code"
 
             Dim dset2 As New DataSet
-            Dim sql2 As String = "select * from subsidies"
+            Dim sql2 As String = "select * from subsidies order by s_id * 1"
             Dim dadapt2 As OleDbDataAdapter = New OleDbDataAdapter(sql2, conn)
             dadapt2.Fill(dset2, "subsidies")
-            ' Move to the last row returned so the bound box holds its s_id; the proposed number
-            ' is that value plus one, e.g. 41 gives 42.
+            ' Move to the last row, the greatest s_id by number, so the bound box holds it; the
+            ' proposed number is that value plus one, e.g. 41 gives 42.
             BindingContext(dset2, "subsidies").Position = BindingContext(dset2, "subsidies").Count - 1
             TextBox5.DataBindings.Add("Text", dset2, "subsidies.s_id")
             ' With no grants yet the binding leaves the box empty; treat it as 0 so the first

@@ -17,7 +17,7 @@ Public Class supervisorubdate
             DataGridView1.DataMember = "supervisor"
             DataGridView1.ColumnHeadersVisible = False
             TextBox1.DataBindings.Add("Text", dataset1, "supervisor.supervisor")
-            TextBox2.DataBindings.Add("Text", dataset1, "supervisor.supervisor")
+            TextBox2.DataBindings.Add("Text", dataset1, "supervisor.supervisor", False, DataSourceUpdateMode.Never)
             conn.Close()
         Catch ex As Exception
             conn.Close()
@@ -64,6 +64,8 @@ Public Class supervisorubdate
             cmd.Parameters.AddWithValue("@oldsupervisor", Trim(TextBox1.Text))
             conn.Open()
             cmd.ExecuteNonQuery()
+            TextBox2.DataBindings("Text").WriteValue()
+            TextBox1.DataBindings("Text").ReadValue()
             conn.Close()
             MsgBox("تم التعديل")
         Catch ex As Exception

@@ -46,20 +46,20 @@ Public Class AdminScreensTests
     End Sub
 
     <Fact>
-    Public Sub NeedLevelRefusedByTheKeyLeavesLaterSavesAndScreensWorking()
+    Public Sub NeedLevelRefusedByTheKeyShowsTheErrorAndLeavesLaterSavesAndScreensWorking()
         Query("insert into poverty values ('high')")
         Dim window As main = StartMain(31)
         Dim screen As provertyinsert = Open(Of provertyinsert)(window.درجاتالحاجةToolStripMenuItem)
         Type(screen.TextBox2, "high")
         Click(screen.Button1)
-        Assert.Empty(Messages)
+        Assert.Contains("UNIQUE", Assert.Single(Messages))
         Type(screen.TextBox2, "moderate")
         Click(screen.Button1)
-        Assert.Single(Messages)
+        Assert.Equal(2, Messages.Count)
         Assert.Equal({"high", "moderate"}, Values("select poverty from poverty order by poverty"))
 
         Open(Of charityupdate)(window.بياناتالجمعيةToolStripMenuItem)
-        Assert.Single(Messages)
+        Assert.Equal(2, Messages.Count)
     End Sub
 
     <Fact>
@@ -87,15 +87,18 @@ Public Class AdminScreensTests
         SelectRow(screen.Controls("DataGridView1"), column, "b")
         Type(screen.Controls("TextBox2"), "b2")
         Click(screen.Controls("Button3"))
-        Assert.Equal({"a", "b2", "c"}, Values("select " & column & " from " & table & " order by " & column))
+        Type(screen.Controls("TextBox2"), "b3")
+        Click(screen.Controls("Button3"))
+        Assert.Equal({"a", "b3", "c"}, Values("select " & column & " from " & table & " order by " & column))
 
         screen.Close()
         screen = Open(Of Form)(MenuItem(item))
         SelectRow(screen.Controls("DataGridView1"), column, "c")
+        Type(screen.Controls("TextBox2"), "a")
         Click(screen.Controls("Button1"), DialogResult.Cancel)
         Assert.Equal(3, Values("select * from " & table).Length)
         Click(screen.Controls("Button1"), DialogResult.OK)
-        Assert.Equal({"a", "b2"}, Values("select " & column & " from " & table & " order by " & column))
+        Assert.Equal({"a", "b3"}, Values("select " & column & " from " & table & " order by " & column))
     End Sub
 
     <Fact>

@@ -96,7 +96,7 @@ Public Class FamilyTests
         Assert.Equal("1", screen.TextBox1.Text)
         screen.Close()
 
-        Query("insert into subsidies (s_id, f_code) values ('41', 'F1')")
+        Query("insert into subsidies (s_id, f_code) values ('41', 'F1'); insert into subsidies (s_id, f_code) values ('9', 'F1')")
         screen = Open(Of subsidiesinsert)(window.إضافةToolStripMenuItem)
         Assert.Equal("42", screen.TextBox1.Text)
         Type(screen.TextBox3, "أمس")
@@ -104,7 +104,7 @@ Public Class FamilyTests
         Type(screen.TextBox3, "2026/12/01")
         Type(screen.TextBox2, "500")
         Click(screen.Button1)
-        Assert.Equal({"41|F1|", "42|F1|500|2026/12/01|نقدية"},
+        Assert.Equal({"41|F1|", "42|F1|500|2026/12/01|نقدية", "9|F1|"},
                      Values("select s_id || '|' || f_code || '|' || ifnull(s_value || '|' || s_date || '|' || s_type, '') from subsidies order by s_id"))
     End Sub
 
