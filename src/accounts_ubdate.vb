@@ -34,7 +34,7 @@ Public Class accounts_ubdate
             rowPassport = BindingContext(dataset1, "accounts").Current("passport")
         End If
         Dim boxes() As CheckBox = {CheckBox1, CheckBox2, CheckBox3, CheckBox4, CheckBox5}
-        For bit As Integer = 0 To 4
+        For bit As Integer = 0 To boxes.Length - 1
             boxes(bit).Checked = (rowPassport And (1 << bit)) <> 0
         Next
     End Sub

@@ -41,7 +41,7 @@ Public Class charityupdate
         Catch ex As Exception
 
             conn.Close()
-            MsgBox((ex).Message)
+            MsgBox(ex.Message)
 
         End Try
 
@@ -74,7 +74,7 @@ Public Class charityupdate
 
         Catch ex As Exception
             conn.Close()
-            MsgBox((ex).Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
